@@ -1,0 +1,3 @@
+Public Class Notepad
+
+End Class
