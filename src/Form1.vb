@@ -17,17 +17,16 @@ Public Class Form1
         Me.Close()
     End Sub
     ''' <summary>
-    ''' These fields persist between clicks and belong to one window. Their values from one click
-    ''' are what the next click displays.
+    ''' These fields persist between clicks and belong to one window.
     ''' </summary>
     Dim el As String
     Dim type As String
     Dim elementName As String
     Dim notfound As String
-    Dim am As Single
+    Dim am As String
     ''' <summary>
-    ''' Looks up the symbol typed in TextBox1 and stores its mass, category and name in the form's
-    ''' fields. Displaying happens at the top of the next click, not at the end of this one.
+    ''' Looks up the symbol typed in TextBox1, stores its mass, category and name in the form's
+    ''' fields and displays them.
     ''' </summary>
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
 
@@ -35,18 +34,14 @@ Public Class Form1
         ' the not-found message.
         el = TextBox1.Text
         'List of Elements
-        TextBox2.Text = am
-        TextBox3.Text = type
-        TextBox4.Text = elementName
         ' Each test is an exact, case-sensitive match against two spellings only: the usual
         ' capitalised symbol and all lower case. "CA" or "cA" match nothing and fall to the Else
         ' branch. Since at most one branch can match, the order of the branches does not change
         ' any result, and new elements can go anywhere before Else.
         If el = "H" Or el = "h" Then
-            ' The string literal is converted to Single at run time using the current culture's
-            ' number format. A Single holds about seven significant digits, and turning it back
-            ' into text drops trailing zeros, so "4.00260" shows as 4.0026, "83.80" as 83.8 and
-            ' "98.00" as 98.
+            ' The string is read by Val, which always takes the period as the decimal point, and
+            ' the number is shown in the current culture's format, which drops trailing zeros, so
+            ' "4.00260" shows as 4.0026, "83.80" as 83.8 and "98.00" as 98.
             am = "1.007825"
             type = "Non-Metals"
             elementName = "Hydrogen"
@@ -88,7 +83,7 @@ Public Class Form1
             elementName = "Neon"
         ElseIf el = "Na" Or el = "na" Then
             am = "22.990"
-            type = "Inert Gasses"
+            type = "Metals"
             elementName = "Sodium"
         ElseIf el = "Mg" Or el = "mg" Then
             am = "24.305"
@@ -175,7 +170,7 @@ Public Class Form1
             type = "Semi-Conductors"
             elementName = "Germanium"
         ElseIf el = "As" Or el = "as" Then
-            am = "74.992"
+            am = "74.922"
             type = "Semi-Conductors"
             elementName = "Arsenic"
         ElseIf el = "Se" Or el = "se" Then
@@ -299,7 +294,7 @@ Public Class Form1
             type = "Metals"
             elementName = "Iridium"
         ElseIf el = "Pt" Or el = "pt" Then
-            am = "192.08"
+            am = "195.08"
             type = "Metals"
             elementName = "Platinum"
         ElseIf el = "Au" Or el = "au" Then
@@ -516,8 +511,11 @@ Public Class Form1
             TextBox2.Clear()
             TextBox3.Clear()
             TextBox4.Clear()
-
+            Exit Sub
         End If
+        TextBox2.Text = Val(am)
+        TextBox3.Text = type
+        TextBox4.Text = elementName
     End Sub
 
     Private Sub HowToUseToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HowToUseToolStripMenuItem.Click

@@ -1,11 +1,7 @@
 Public Class FormTests
 
-    ''' <summary>
-    ''' Presses Search twice, as a user double-clicks it: the first click looks up, the second shows.
-    ''' </summary>
     Private Shared Sub Search(ByVal form As Form1, ByVal symbol As String)
         form.TextBox1.Text = symbol
-        form.Button1.PerformClick()
         form.Button1.PerformClick()
     End Sub
 
@@ -21,7 +17,28 @@ Public Class FormTests
             Assert.Equal({"40.078", "Metals", "Calcium"}, Shown(form))
             Search(form, "fe")
             Assert.Equal({"55.845", "Metals", "Iron"}, Shown(form))
+            Search(form, "Na")
+            Assert.Equal({"22.99", "Metals", "Sodium"}, Shown(form))
+            Search(form, "pt")
+            Assert.Equal({"195.08", "Metals", "Platinum"}, Shown(form))
+            Search(form, "As")
+            Assert.Equal({"74.922", "Semi-Conductors", "Arsenic"}, Shown(form))
         End Using
+    End Sub
+
+    <Fact>
+    Public Sub LookupReadsMassesWithAPeriodUnderACommaLocale()
+        Dim before = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("de-DE")
+        Try
+            Using form As New Form1
+                form.Show()
+                Search(form, "Ca")
+                Assert.Equal("40,078", form.TextBox2.Text)
+            End Using
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = before
+        End Try
     End Sub
 
     <Fact>
