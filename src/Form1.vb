@@ -387,6 +387,7 @@ Public Class Form1
             elementName = "Ununquadium"
         ElseIf el = "Uup" Or el = "uup" Then
             notfound = "Unknown"
+            am = "000"
             type = "Metals"
             elementName = "Ununpentium"
         ElseIf el = "Uuh" Or el = "uuh" Then
