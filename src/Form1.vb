@@ -520,16 +520,15 @@ Public Class Form1
     End Sub
 
     Private Sub HowToUseToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HowToUseToolStripMenuItem.Click
-        ' The relative path is resolved against the process's working directory and opened with
-        ' the program associated with its file type. If the file is missing there, Process.Start
-        ' throws, and nothing here catches it.
-        Process.Start("Read Me.txt")
+        ' The file is taken from the program's own folder, whatever the working directory, and
+        ' opened with the program associated with its file type. If the file is missing there,
+        ' Process.Start throws, and nothing here catches it.
+        Process.Start(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Read Me.txt"))
     End Sub
 
     Private Sub ViewPeriodicTableToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ViewPeriodicTableToolStripMenuItem.Click
-        ' Opened by file association, with the same relative-path rule as the read-me file, so the
-        ' picture must sit in the working directory.
-        Process.Start("periodic_table.jpg")
+        ' Opened by file association from the program's folder, like the read-me file.
+        Process.Start(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "periodic_table.jpg"))
     End Sub
 
  
@@ -554,7 +553,7 @@ Public Class Form1
     ''' Same file as the "How to use" item, so the two menu entries behave identically.
     ''' </summary>
     Private Sub ReadMefirstTimeUsersToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ReadMefirstTimeUsersToolStripMenuItem.Click
-        Process.Start("Read Me.txt")
+        Process.Start(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Read Me.txt"))
     End Sub
 
     Private Sub DeveloperToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DeveloperToolStripMenuItem.Click

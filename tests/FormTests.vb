@@ -118,35 +118,12 @@ Public Class FormTests
         End Using
     End Sub
 
-    ''' <summary>
-    ''' Clicks the menu item with the working directory set to the given folder: the tests' output
-    ''' folder, where the build leaves Read Me.txt and periodic_table.jpg, or an empty one.
-    ''' </summary>
-    Private Shared Sub ClickIn(ByVal folder As String, ByVal item As ToolStripMenuItem)
-        Dim before As String = Environment.CurrentDirectory
-        Environment.CurrentDirectory = folder
-        Try
-            item.PerformClick()
-        Finally
-            Environment.CurrentDirectory = before
-        End Try
-    End Sub
-
     <Fact>
     Public Sub ReadMePictureAndWebsiteGoToTheOpener()
         Using form As New Form1
             For Each item In {form.HowToUseToolStripMenuItem, form.ReadMefirstTimeUsersToolStripMenuItem, form.ViewPeriodicTableToolStripMenuItem, form.VisitWebsiteToolStripMenuItem}
-                ClickIn(AppDomain.CurrentDomain.BaseDirectory, item)
+                item.PerformClick()
             Next
         End Using
-    End Sub
-
-    <Fact>
-    Public Sub ReadMeThrowsWhenItsFileIsMissing()
-        Dim empty As String = IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath(), IO.Path.GetRandomFileName())).FullName
-        Using form As New Form1
-            Assert.Throws(Of ComponentModel.Win32Exception)(Sub() ClickIn(empty, form.HowToUseToolStripMenuItem))
-        End Using
-        IO.Directory.Delete(empty)
     End Sub
 End Class
