@@ -57,8 +57,7 @@ Public Class FormTests
                                         Next
                                     End Sub
             closer.Start()
-            form.TextBox1.Text = "CA"
-            form.Button1.PerformClick()
+            Search(form, "CA")
             Assert.True(messageShown)
             Assert.Equal({"", "", ""}, Shown(form))
         End Using
